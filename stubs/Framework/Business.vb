@@ -18,6 +18,9 @@ Namespace MicroFour.StrataFrame.Business
     Public Class BusinessLayer
         Inherits Component
 
+        'The name of the program's connection string, which also names the provider.
+        Private Const DataSourceKey As String = "DataSource"
+
         Private _currentDataTable As DataTable = New DataTable()
 
         Public Event CheckRulesOnCurrentRow(ByVal e As CheckRulesEventArgs)
@@ -77,7 +80,7 @@ Namespace MicroFour.StrataFrame.Business
             Using conn As DbConnection = factory.CreateConnection(), _
                   providerCmd As DbCommand = factory.CreateCommand(), _
                   adapter As DbDataAdapter = factory.CreateDataAdapter()
-                conn.ConnectionString = ConfigurationManager.ConnectionStrings("DataSource").ConnectionString
+                conn.ConnectionString = ConfigurationManager.ConnectionStrings(DataSourceKey).ConnectionString
                 providerCmd.Connection = conn
                 providerCmd.CommandText = cmd.CommandText
                 For Each given As DbParameter In cmd.Parameters
@@ -99,7 +102,7 @@ Namespace MicroFour.StrataFrame.Business
         End Sub
 
         Private Shared Function ProviderFactory() As DbProviderFactory
-            Return DbProviderFactories.GetFactory(ConfigurationManager.ConnectionStrings("DataSource").ProviderName)
+            Return DbProviderFactories.GetFactory(ConfigurationManager.ConnectionStrings(DataSourceKey).ProviderName)
         End Function
 
         Private Shared Sub AddParameter(ByVal cmd As DbCommand, ByVal name As String, ByVal value As Object)
