@@ -19,21 +19,18 @@ Public Class Form1
         ' The declared type of the variable picks which FillByPrimaryKey is called. A method that
         ' is not overridable is bound at compile time, so the BusinessLayer version runs even on a
         ' CustomersBO.
-        Using bo As BusinessLayer = CustomersBO1
-            bo.FillByPrimaryKey(IdToLoad)
-        End Using
+        Dim bo As BusinessLayer = CustomersBO1
+        bo.FillByPrimaryKey(IdToLoad)
     End Sub
 
     Private Sub lnkFillBySuperBase_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkFillBySuperBase.LinkClicked
-        Using bo As SuperBaseBO = CustomersBO1
-            bo.FillByPrimaryKey(IdToLoad)
-        End Using
+        Dim bo As SuperBaseBO = CustomersBO1
+        bo.FillByPrimaryKey(IdToLoad)
     End Sub
 
     Private Sub lnkFillByBase_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkFillByBase.LinkClicked
-        Using bo As BaseBO = CustomersBO1
-            bo.FillByPrimaryKey(IdToLoad)
-        End Using
+        Dim bo As BaseBO = CustomersBO1
+        bo.FillByPrimaryKey(IdToLoad)
     End Sub
 
 
@@ -47,10 +44,9 @@ Public Class Form1
     Private Sub lnkFillByIndirectShadows_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkFillByIndirectShadows.LinkClicked
         ' A Shadows member is not reached through a base-type variable, so the BusinessLayer
         ' method runs here.
-        Using bo As BusinessLayer = ShadowsCustomersBO1
-            bo.FillByPrimaryKey(IdToLoad)
-            CustomersBO1.CopyDataFrom(bo, BusinessCloneDataType.ClearAndFillFromDefaultView)
-        End Using
+        Dim bo As BusinessLayer = ShadowsCustomersBO1
+        bo.FillByPrimaryKey(IdToLoad)
+        CustomersBO1.CopyDataFrom(bo, BusinessCloneDataType.ClearAndFillFromDefaultView)
     End Sub
 
     Private Sub TestShadowsVsOverloads()

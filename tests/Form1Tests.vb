@@ -40,10 +40,15 @@ Public Class Form1Tests
         Using form As Form1 = New Form1()
             ClickLink(form, linkName)
             AssertShown(form, specialField, "Anderson", "Carol")
+            'The link leaves the form's BOs undisposed, still in the form's container.
+            For Each boName As String In New String() {"CustomersBO1", "ShadowsCustomersBO1"}
+                Dim bo As ComponentModel.Component = CType(GetType(Form1).GetProperty(boName, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), ComponentModel.Component)
+                Assert.NotNull(bo.Site)
+            Next
         End Using
     End Sub
 
-    'Each click disposes the form's own BO in a Using block; the next click must still fill and show it.
+    'Each click fills and shows the form's own BO again.
     <Fact()> _
     Public Sub LinksWorkAfterEachOther()
         Using form As Form1 = New Form1()
